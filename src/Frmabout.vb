@@ -1,0 +1,8 @@
+Public Class Frmabout
+
+    Private Sub Calculate_Click(sender As Object, e As EventArgs) Handles Calculate.Click
+        frmmain.Show()
+        ' Hidden rather than closed, so this window can be reopened.
+        Me.Hide()
+    End Sub
+End Class
