@@ -108,25 +108,25 @@ Public Class JobTests
         Assert.Equal({"1", "-3", "2"}, {calculation.box1.Text, calculation.box2.Text, calculation.box3.Text})
     End Sub
 
+    ' Opens a form from the main window's menu, then its back button brings the main window back.
+    Private Shared Sub AssertMenuOpensAndBackReturns(menuItem As ToolStripMenuItem, opened As Form, back As Button)
+        menuItem.PerformClick()
+        Assert.True(opened.Visible)
+        Assert.False(Forms.frmmain.Visible)
+        back.PerformClick()
+        Assert.True(Forms.frmmain.Visible)
+        Assert.False(opened.Visible)
+    End Sub
+
     <Fact>
     Public Sub HelpOpensFromMenuAndGoesBack()
         Forms.frmmain.Show()
-        Forms.frmmain.راهنماToolStripMenuItem.PerformClick()
-        Assert.True(Forms.Frmhelp.Visible)
-        Assert.False(Forms.frmmain.Visible)
-        Forms.Frmhelp.Calculate.PerformClick()
-        Assert.True(Forms.frmmain.Visible)
-        Assert.False(Forms.Frmhelp.Visible)
+        AssertMenuOpensAndBackReturns(Forms.frmmain.راهنماToolStripMenuItem, Forms.Frmhelp, Forms.Frmhelp.Calculate)
     End Sub
 
     <Fact>
     Public Sub AboutOpensFromMenuAndGoesBack()
         Forms.frmmain.Show()
-        Forms.frmmain.دربارهماToolStripMenuItem.PerformClick()
-        Assert.True(Forms.Frmabout.Visible)
-        Assert.False(Forms.frmmain.Visible)
-        Forms.Frmabout.Calculate.PerformClick()
-        Assert.True(Forms.frmmain.Visible)
-        Assert.False(Forms.Frmabout.Visible)
+        AssertMenuOpensAndBackReturns(Forms.frmmain.دربارهماToolStripMenuItem, Forms.Frmabout, Forms.Frmabout.Calculate)
     End Sub
 End Class
