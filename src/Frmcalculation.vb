@@ -11,6 +11,13 @@ Public Class Frmcalculation
         a = Val(box1.Text)
         b = Val(box2.Text)
         c = Val(box3.Text)
+        ' With a=0 the equation is not quadratic and the formulas below would divide by zero.
+        If (a = 0) Then
+            MsgBox("معادله درجه دوم نیست", MsgBoxStyle.OkOnly)
+            x1.Text = ""
+            x2.Text = ""
+            Exit Sub
+        End If
         ' Sqrt of a negative discriminant gives NaN, and NaN compares false, so only the first
         ' check below can fire then.
         delta = Math.Sqrt(b ^ 2 - 4 * a * c)
@@ -18,8 +25,8 @@ Public Class Frmcalculation
 
         If (b ^ 2 - 4 * a * c < 0) Then
             MsgBox("معادله ریشه حقیقی ندارد", MsgBoxStyle.OkOnly)
-            x1.Text = (-1 * b - delta) / (2 * a)
-            x2.Text = (-1 * b + delta) / (2 * a)
+            x1.Text = ""
+            x2.Text = ""
         End If
 
         If (delta = 0) Then
@@ -59,6 +66,11 @@ Public Class Frmcalculation
         delta = Math.Sqrt(b ^ 2 - 4 * a * c)
         x1.Text = (-1 * b - delta) / (2 * a)
         x2.Text = (-1 * b + delta) / (2 * a)
+        ' With a=0 or no real root the formulas give no root to show.
+        If (a = 0 Or b ^ 2 - 4 * a * c < 0) Then
+            x1.Text = ""
+            x2.Text = ""
+        End If
 
         l1.Text = b
         l2.Text = a

@@ -71,7 +71,7 @@ Public Class JobTests
     <Theory>
     <InlineData("1", "-3", "2", Nothing, "1", "2")>
     <InlineData("1", "2", "1", "معادله یک ریشه مضاعف دارد", "-1", "-1")>
-    <InlineData("1", "", "1", "معادله ریشه حقیقی ندارد", "NaN", "NaN")>
+    <InlineData("1", "", "1", "معادله ریشه حقیقی ندارد", "", "")>
     Public Sub CalculateGivesRootsOrSaysWhyNot(a As String, b As String, c As String, message As String, root1 As String, root2 As String)
         Dim calculation = OpenCalculation(a, b, c)
         Dim messages = ClickClosingBoxes(calculation.Calculate)
