@@ -64,12 +64,13 @@ Public Class Frmcalculation
         b = Val(box2.Text)
         c = Val(box3.Text)
         delta = Math.Sqrt(b ^ 2 - 4 * a * c)
-        x1.Text = (-1 * b - delta) / (2 * a)
-        x2.Text = (-1 * b + delta) / (2 * a)
         ' With a=0 or no real root the formulas give no root to show.
         If (a = 0 Or b ^ 2 - 4 * a * c < 0) Then
             x1.Text = ""
             x2.Text = ""
+        Else
+            x1.Text = (-1 * b - delta) / (2 * a)
+            x2.Text = (-1 * b + delta) / (2 * a)
         End If
 
         l1.Text = b
