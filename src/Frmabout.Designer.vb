@@ -23,7 +23,7 @@ Partial Class Frmabout
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.Calculate = New System.Windows.Forms.Button()
+        Me.Back = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Label1
@@ -39,24 +39,24 @@ Partial Class Frmabout
             " 1.0" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "www.sample-site.example" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "info@sample-site.example" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'Calculate
+        'Back
         '
-        Me.Calculate.Font = New System.Drawing.Font("B Yekan", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.Calculate.Location = New System.Drawing.Point(16, 316)
-        Me.Calculate.Margin = New System.Windows.Forms.Padding(7)
-        Me.Calculate.Name = "Calculate"
-        Me.Calculate.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.Calculate.Size = New System.Drawing.Size(319, 41)
-        Me.Calculate.TabIndex = 1
-        Me.Calculate.Text = "بازگشت"
-        Me.Calculate.UseVisualStyleBackColor = True
+        Me.Back.Font = New System.Drawing.Font("B Yekan", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Back.Location = New System.Drawing.Point(16, 316)
+        Me.Back.Margin = New System.Windows.Forms.Padding(7)
+        Me.Back.Name = "Back"
+        Me.Back.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.Back.Size = New System.Drawing.Size(319, 41)
+        Me.Back.TabIndex = 1
+        Me.Back.Text = "بازگشت"
+        Me.Back.UseVisualStyleBackColor = True
         '
         'Frmabout
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(351, 365)
-        Me.Controls.Add(Me.Calculate)
+        Me.Controls.Add(Me.Back)
         Me.Controls.Add(Me.Label1)
         Me.Name = "Frmabout"
         Me.ShowInTaskbar = False
@@ -67,5 +67,5 @@ Partial Class Frmabout
 
     End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Calculate As System.Windows.Forms.Button
+    Friend WithEvents Back As System.Windows.Forms.Button
 End Class

@@ -1,6 +1,6 @@
 Public Class Frmabout
 
-    Private Sub Calculate_Click(sender As Object, e As EventArgs) Handles Calculate.Click
+    Private Sub Back_Click(sender As Object, e As EventArgs) Handles Back.Click
         frmmain.Show()
         ' Hidden rather than closed, so this window can be reopened.
         Me.Hide()

@@ -23,20 +23,20 @@ Partial Class Frmhelp
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Frmhelp))
-        Me.Calculate = New System.Windows.Forms.Button()
+        Me.Back = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
-        'Calculate
+        'Back
         '
-        Me.Calculate.Font = New System.Drawing.Font("B Yekan", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.Calculate.Location = New System.Drawing.Point(16, 490)
-        Me.Calculate.Margin = New System.Windows.Forms.Padding(7)
-        Me.Calculate.Name = "Calculate"
-        Me.Calculate.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.Calculate.Size = New System.Drawing.Size(163, 41)
-        Me.Calculate.TabIndex = 1
-        Me.Calculate.Text = "بازگشت"
-        Me.Calculate.UseVisualStyleBackColor = True
+        Me.Back.Font = New System.Drawing.Font("B Yekan", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Back.Location = New System.Drawing.Point(16, 490)
+        Me.Back.Margin = New System.Windows.Forms.Padding(7)
+        Me.Back.Name = "Back"
+        Me.Back.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.Back.Size = New System.Drawing.Size(163, 41)
+        Me.Back.TabIndex = 1
+        Me.Back.Text = "بازگشت"
+        Me.Back.UseVisualStyleBackColor = True
         '
         'Frmhelp
         '
@@ -45,7 +45,7 @@ Partial Class Frmhelp
         Me.BackgroundImage = CType(resources.GetObject("$this.BackgroundImage"), System.Drawing.Image)
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(761, 710)
-        Me.Controls.Add(Me.Calculate)
+        Me.Controls.Add(Me.Back)
         Me.DoubleBuffered = True
         Me.Name = "Frmhelp"
         Me.ShowInTaskbar = False
@@ -53,5 +53,5 @@ Partial Class Frmhelp
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Calculate As System.Windows.Forms.Button
+    Friend WithEvents Back As System.Windows.Forms.Button
 End Class

@@ -1,6 +1,6 @@
 Public Class Frmhelp
 
-    Private Sub Calculate_Click(sender As Object, e As EventArgs) Handles Calculate.Click
+    Private Sub Back_Click(sender As Object, e As EventArgs) Handles Back.Click
         frmmain.Show()
         ' Hiding instead of closing leaves this form undisposed for reuse.
         Me.Hide()

@@ -121,12 +121,12 @@ Public Class JobTests
     <Fact>
     Public Sub HelpOpensFromMenuAndGoesBack()
         Forms.frmmain.Show()
-        AssertMenuOpensAndBackReturns(Forms.frmmain.راهنماToolStripMenuItem, Forms.Frmhelp, Forms.Frmhelp.Calculate)
+        AssertMenuOpensAndBackReturns(Forms.frmmain.راهنماToolStripMenuItem, Forms.Frmhelp, Forms.Frmhelp.Back)
     End Sub
 
     <Fact>
     Public Sub AboutOpensFromMenuAndGoesBack()
         Forms.frmmain.Show()
-        AssertMenuOpensAndBackReturns(Forms.frmmain.دربارهماToolStripMenuItem, Forms.Frmabout, Forms.Frmabout.Calculate)
+        AssertMenuOpensAndBackReturns(Forms.frmmain.دربارهماToolStripMenuItem, Forms.Frmabout, Forms.Frmabout.Back)
     End Sub
 End Class
