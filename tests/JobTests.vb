@@ -110,6 +110,7 @@ Public Class JobTests
 
     ' Opens a form from the main window's menu, then its back button brings the main window back.
     Private Shared Sub AssertMenuOpensAndBackReturns(menuItem As ToolStripMenuItem, opened As Form, back As Button)
+        Forms.frmmain.Show()
         menuItem.PerformClick()
         Assert.True(opened.Visible)
         Assert.False(Forms.frmmain.Visible)
@@ -120,13 +121,11 @@ Public Class JobTests
 
     <Fact>
     Public Sub HelpOpensFromMenuAndGoesBack()
-        Forms.frmmain.Show()
         AssertMenuOpensAndBackReturns(Forms.frmmain.راهنماToolStripMenuItem, Forms.Frmhelp, Forms.Frmhelp.Back)
     End Sub
 
     <Fact>
     Public Sub AboutOpensFromMenuAndGoesBack()
-        Forms.frmmain.Show()
         AssertMenuOpensAndBackReturns(Forms.frmmain.دربارهماToolStripMenuItem, Forms.Frmabout, Forms.Frmabout.Back)
     End Sub
 End Class
